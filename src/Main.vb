@@ -25,7 +25,7 @@ Public Class Main
             Application.Exit()
             Return
         End If
-
+        Form1_Load(sender, e)
     End Sub
 
     Private Function CanOpenDatabase() As Boolean
@@ -49,7 +49,7 @@ Public Class Main
             Return False
         End Try
     End Function
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form1_Load(sender As Object, e As EventArgs)
         recog.EmulateRecognizeAsync(1)
         AddHandler recog.SpeechRecognized, AddressOf Recevent
         AddHandler recog.SpeechRecognitionRejected, AddressOf Recfailevent

@@ -1,10 +1,467 @@
 Partial Public Class SA5DataSet
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Sub New()
+        MyBase.New("SA5DataSet")
+        Me.Tables.AddRange(New Global.System.Data.DataTable() {New BasicInfoDataTable(), New Contact1DataTable(), New Contact2DataTable(), New ContactString1DataTable(), New ContactString2DataTable(), New Content1DataTable(), New Content2DataTable(), New ReduceQuestDataTable(), New ReduceStringDataTable(), New SpecialCaseDataTable()})
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public ReadOnly Property BasicInfo() As BasicInfoDataTable
+        Get
+            Return CType(Me.Tables("BasicInfo"),BasicInfoDataTable)
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public ReadOnly Property Contact1() As Contact1DataTable
+        Get
+            Return CType(Me.Tables("Contact1"),Contact1DataTable)
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public ReadOnly Property Contact2() As Contact2DataTable
+        Get
+            Return CType(Me.Tables("Contact2"),Contact2DataTable)
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public ReadOnly Property ContactString1() As ContactString1DataTable
+        Get
+            Return CType(Me.Tables("ContactString1"),ContactString1DataTable)
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public ReadOnly Property ContactString2() As ContactString2DataTable
+        Get
+            Return CType(Me.Tables("ContactString2"),ContactString2DataTable)
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public ReadOnly Property Content1() As Content1DataTable
+        Get
+            Return CType(Me.Tables("Content1"),Content1DataTable)
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public ReadOnly Property Content2() As Content2DataTable
+        Get
+            Return CType(Me.Tables("Content2"),Content2DataTable)
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public ReadOnly Property ReduceQuest() As ReduceQuestDataTable
+        Get
+            Return CType(Me.Tables("ReduceQuest"),ReduceQuestDataTable)
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public ReadOnly Property ReduceString() As ReduceStringDataTable
+        Get
+            Return CType(Me.Tables("ReduceString"),ReduceStringDataTable)
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public ReadOnly Property SpecialCase() As SpecialCaseDataTable
+        Get
+            Return CType(Me.Tables("SpecialCase"),SpecialCaseDataTable)
+        End Get
+    End Property
+    
+    '''<summary>
+    '''Base of the ten strongly named DataTable classes: the columns in the database's order, with ID as
+    '''the auto-number key, Count as Short and the others as text.
+    '''</summary>
+    Public MustInherit Class SA5DataTable
+        Inherits Global.System.Data.DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal tableName As String, ByVal ParamArray columnNames() As String)
+            MyBase.New(tableName)
+            For Each columnName As String In columnNames
+                Me.Columns.Add(columnName, If(columnName = "ID", GetType(Integer), If(columnName = "Count", GetType(Short), GetType(String))))
+            Next
+            Me.IDColumn.AutoIncrement = true
+            Me.IDColumn.AutoIncrementSeed = -1
+            Me.IDColumn.AutoIncrementStep = -1
+            Me.PrimaryKey = New Global.System.Data.DataColumn() {Me.IDColumn}
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("ID")
+            End Get
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class BasicInfoDataTable
+        Inherits SA5DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("BasicInfo", "ID", "Purpose", "String")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PurposeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("Purpose")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StringColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("String")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New BasicInfoRow(builder)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class Contact1DataTable
+        Inherits SA5DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("Contact1", "String", "ID")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StringColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("String")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Contact1Row(builder)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class Contact2DataTable
+        Inherits SA5DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("Contact2", "String", "ID")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StringColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("String")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Contact2Row(builder)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class ContactString1DataTable
+        Inherits SA5DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("ContactString1", "String  #1", "String #2", "ID")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property _String___1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("String  #1")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property _String__2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("String #2")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ContactString1Row(builder)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class ContactString2DataTable
+        Inherits SA5DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("ContactString2", "String  #1", "String #2", "ID")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property _String___1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("String  #1")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property _String__2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("String #2")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ContactString2Row(builder)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class Content1DataTable
+        Inherits SA5DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("Content1", "String", "ID")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StringColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("String")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Content1Row(builder)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class Content2DataTable
+        Inherits SA5DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("Content2", "String", "ID")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StringColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("String")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Content2Row(builder)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class ReduceQuestDataTable
+        Inherits SA5DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("ReduceQuest", "String", "ID")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StringColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("String")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ReduceQuestRow(builder)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class ReduceStringDataTable
+        Inherits SA5DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("ReduceString", "String  #1", "String #2", "ID")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property _String___1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("String  #1")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property _String__2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("String #2")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ReduceStringRow(builder)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    Partial Public Class SpecialCaseDataTable
+        Inherits SA5DataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New("SpecialCase", "ID", "Description", "Primary Question (Y/N)", "Count", "Enhance Process", "2nd Question (Input)", "3rd Question (Input)", "4th Question (Input)")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DescriptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("Description")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property _Primary_Question__Y_N_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("Primary Question (Y/N)")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("Count")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Enhance_ProcessColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("Enhance Process")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property _2nd_Question__Input_Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.Columns("2nd Question (Input)")
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New SpecialCaseRow(builder)
+        End Function
+    End Class
+    
     Partial Public Class BasicInfoRow
         Inherits Global.System.Data.DataRow
         
         Private tableBasicInfo As BasicInfoDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableBasicInfo = CType(Me.Table,BasicInfoDataTable)
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -678,3 +1135,94 @@ Partial Public Class SA5DataSet
     End Class
     
 End Class
+
+Namespace SA5DataSetTableAdapters
+    
+    '''<summary>
+    '''Base of the ten table adapters. The SELECT names the table's columns; the command builder
+    '''makes the INSERT, UPDATE and DELETE, with their values as ? parameters, keyed on ID.
+    '''</summary>
+    Public MustInherit Class SA5TableAdapter(Of TDataTable As {SA5DataSet.SA5DataTable, New})
+        Inherits Global.System.ComponentModel.Component
+        
+        Private ReadOnly _tableName As String
+        
+        Private ReadOnly _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New()
+            Dim table As New TDataTable()
+            Me._tableName = table.TableName
+            Dim columnNames = From column As Global.System.Data.DataColumn In table.Columns Select "[" & column.ColumnName & "]"
+            Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter("SELECT " & String.Join(", ", columnNames) & " FROM " & Me._tableName, New Global.System.Data.OleDb.OleDbConnection(Global.SpeechRecignition5.My.MySettings.Default.SA5ConnectionString))
+            Dim builder As New Global.System.Data.OleDb.OleDbCommandBuilder(Me._adapter)
+            builder.ConflictOption = Global.System.Data.ConflictOption.OverwriteChanges
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean = true
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overridable Function Fill(ByVal dataTable As TDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me._adapter.Fill(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overridable Overloads Function Update(ByVal dataTable As TDataTable) As Integer
+            Return Me._adapter.Update(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overridable Overloads Function Update(ByVal dataSet As SA5DataSet) As Integer
+            Return Me.Update(CType(dataSet.Tables(Me._tableName),TDataTable))
+        End Function
+    End Class
+    
+    Partial Public Class BasicInfoTableAdapter
+        Inherits SA5TableAdapter(Of SA5DataSet.BasicInfoDataTable)
+    End Class
+    
+    Partial Public Class Contact1TableAdapter
+        Inherits SA5TableAdapter(Of SA5DataSet.Contact1DataTable)
+    End Class
+    
+    Partial Public Class Contact2TableAdapter
+        Inherits SA5TableAdapter(Of SA5DataSet.Contact2DataTable)
+    End Class
+    
+    Partial Public Class ContactString1TableAdapter
+        Inherits SA5TableAdapter(Of SA5DataSet.ContactString1DataTable)
+    End Class
+    
+    Partial Public Class ContactString2TableAdapter
+        Inherits SA5TableAdapter(Of SA5DataSet.ContactString2DataTable)
+    End Class
+    
+    Partial Public Class Content1TableAdapter
+        Inherits SA5TableAdapter(Of SA5DataSet.Content1DataTable)
+    End Class
+    
+    Partial Public Class Content2TableAdapter
+        Inherits SA5TableAdapter(Of SA5DataSet.Content2DataTable)
+    End Class
+    
+    Partial Public Class ReduceQuestTableAdapter
+        Inherits SA5TableAdapter(Of SA5DataSet.ReduceQuestDataTable)
+    End Class
+    
+    Partial Public Class ReduceStringTableAdapter
+        Inherits SA5TableAdapter(Of SA5DataSet.ReduceStringDataTable)
+    End Class
+    
+    Partial Public Class SpecialCaseTableAdapter
+        Inherits SA5TableAdapter(Of SA5DataSet.SpecialCaseDataTable)
+    End Class
+End Namespace
