@@ -59,6 +59,9 @@ Public Class EditBox
 
                 Me.BasicInfoTableAdapter.Update(addedRecords)
             End If
+            ' Reloading the saved table ends its rows' pending state, so a later save does not write
+            ' them again, and gives added rows their database IDs.
+            Me.BasicInfoTableAdapter.Fill(Me.SA5DataSet.BasicInfo)
 
         Catch ex As Exception
             MessageBox.Show("Caught exception: " & ex.Message)
@@ -88,6 +91,7 @@ Public Class EditBox
 
                 Me.Contact1TableAdapter.Update(addedRecords)
             End If
+            Me.Contact1TableAdapter.Fill(Me.SA5DataSet.Contact1)
 
         Catch ex As Exception
             MessageBox.Show("Caught exception: " & ex.Message)
@@ -117,6 +121,7 @@ Public Class EditBox
 
                 Me.Contact2TableAdapter.Update(addedRecords)
             End If
+            Me.Contact2TableAdapter.Fill(Me.SA5DataSet.Contact2)
 
         Catch ex As Exception
             MessageBox.Show("Caught exception: " & ex.Message)
@@ -146,6 +151,7 @@ Public Class EditBox
 
                 Me.ContactString1TableAdapter.Update(addedRecords)
             End If
+            Me.ContactString1TableAdapter.Fill(Me.SA5DataSet.ContactString1)
 
         Catch ex As Exception
             MessageBox.Show("Caught exception: " & ex.Message)
@@ -175,6 +181,7 @@ Public Class EditBox
 
                 Me.ContactString2TableAdapter.Update(addedRecords)
             End If
+            Me.ContactString2TableAdapter.Fill(Me.SA5DataSet.ContactString2)
 
         Catch ex As Exception
             MessageBox.Show("Caught exception: " & ex.Message)
@@ -204,6 +211,7 @@ Public Class EditBox
 
                 Me.Content1TableAdapter.Update(addedRecords)
             End If
+            Me.Content1TableAdapter.Fill(Me.SA5DataSet.Content1)
 
         Catch ex As Exception
             MessageBox.Show("Caught exception: " & ex.Message)
@@ -233,6 +241,7 @@ Public Class EditBox
 
                 Me.Content2TableAdapter.Update(addedRecords)
             End If
+            Me.Content2TableAdapter.Fill(Me.SA5DataSet.Content2)
 
         Catch ex As Exception
             MessageBox.Show("Caught exception: " & ex.Message)
@@ -262,6 +271,7 @@ Public Class EditBox
 
                 Me.ReduceQuestTableAdapter.Update(addedRecords)
             End If
+            Me.ReduceQuestTableAdapter.Fill(Me.SA5DataSet.ReduceQuest)
 
         Catch ex As Exception
             MessageBox.Show("Caught exception: " & ex.Message)
@@ -291,6 +301,7 @@ Public Class EditBox
 
                 Me.ReduceStringTableAdapter.Update(addedRecords)
             End If
+            Me.ReduceStringTableAdapter.Fill(Me.SA5DataSet.ReduceString)
 
         Catch ex As Exception
             MessageBox.Show("Caught exception: " & ex.Message)
@@ -320,6 +331,7 @@ Public Class EditBox
 
                 Me.SpecialCaseTableAdapter.Update(addedRecords)
             End If
+            Me.SpecialCaseTableAdapter.Fill(Me.SA5DataSet.SpecialCase)
 
         Catch ex As Exception
             MessageBox.Show("Caught exception: " & ex.Message)

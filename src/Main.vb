@@ -231,6 +231,7 @@ Public Class Main
                 '--------------- Ask how many reducing activities added if any                       
                 OutputS = BasicD(12) '--------------------- Reduce complete ----------------------
                 BoxType = 4
+                SkipNumber = 2 ' GoAgain at the end of the loop leaves SkipNumber below 2; keep Reply on the message box
                 Reply()
                 If ResponseNumber = 6 Then '--------------------- Yes i want to change something ----------------------
                     OutputS = BasicD(13) '--------------------- Reduce complete ----------------------

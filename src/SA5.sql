@@ -15,7 +15,7 @@ INSERT INTO BasicInfo (Purpose, [String]) VALUES
     ('Greeting', 'Hello, I am the Synthetic Auditor.'),
     ('Ask the name', 'What is your name?'),
     ('Ask the date of birth', 'What is your date of birth? Please use the format MM/DD/YY.'),
-    ('After the name', 'thank you for taking part in this session.'),
+    ('After the name', 'is the name I will use. Thank you for taking part.'),
     ('Introduction', 'We will go through the work you do, one activity at a time.'),
     ('Introduction', 'I will ask a question and you answer in a few words.'),
     ('Introduction', 'Some answers are spoken, some are typed.'),
@@ -38,13 +38,13 @@ INSERT INTO BasicInfo (Purpose, [String]) VALUES
 INSERT INTO Contact1 ([String]) VALUES ('I see.'), ('Thank you, that helps.'), ('Let us look at that more closely.');
 INSERT INTO Contact2 ([String]) VALUES ('Good.'), ('That is useful to know.'), ('Let us go on.');
 INSERT INTO ContactString1 ([String  #1], [String #2]) VALUES
-    ('You said', '. Please tell me more about it.'),
-    ('So your answer is', '. How does that work day to day?'),
-    ('About', ', what takes the most time?');
+    ('You said', '- please tell me more about it.'),
+    ('So your answer is', '- how does that work day to day?'),
+    ('About', '- what takes the most time?');
 INSERT INTO ContactString2 ([String  #1], [String #2]) VALUES
-    ('You mentioned', '. Who else takes part in it?'),
-    ('Regarding', ', what would make it easier?'),
-    ('Thank you. About', ', how often does it happen?');
+    ('You mentioned', '- who else takes part in it?'),
+    ('Regarding', '- what would make it easier?'),
+    ('Thank you. About', '- how often does it happen?');
 INSERT INTO Content1 ([String]) VALUES
     ('What is the main activity of your working day?'),
     ('Which task takes most of your time?'),
@@ -60,7 +60,7 @@ INSERT INTO ReduceQuest ([String]) VALUES
 INSERT INTO ReduceString ([String  #1], [String #2]) VALUES
     ('Could', 'be done in less time?'),
     ('Is there a step in', 'that could be left out?'),
-    ('Could someone else help with', '?');
+    ('Could someone else help with', 'now and then?');
 INSERT INTO SpecialCase (Description, [Primary Question (Y/N)], [Count], [Enhance Process],
         [2nd Question (Input)], [3rd Question (Input)], [4th Question (Input)]) VALUES
     ('Meetings', 'Do you spend much of your week in meetings?', 0, 'Which meeting could be shorter?',

@@ -21,6 +21,27 @@ Namespace Global.C1.Win.C1TrueDBGrid
             End Set
         End Property
 
+        ''' <summary>
+        ''' Mono's DataGridView loses track of its own new row on a bound list: it adds items that
+        ''' nobody typed and fails when a typed one is committed. So a click on the new row adds the
+        ''' item to the bound list here, and no other move goes into the new row.
+        ''' </summary>
+        Protected Overrides Function SetCurrentCellAddressCore(columnIndex As Integer, rowIndex As Integer, setAnchorCellAddress As Boolean, validateCurrentCell As Boolean, throughMouseClick As Boolean) As Boolean
+            If rowIndex < 0 OrElse rowIndex <> NewRowIndex Then Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+            If throughMouseClick Then
+                EndEdit()
+                BoundRows.EndCurrentEdit()
+                BoundRows.AddNew()
+            End If
+            Return False
+        End Function
+
+        Private ReadOnly Property BoundRows As CurrencyManager
+            Get
+                Return CType(BindingContext(DataSource, DataMember), CurrencyManager)
+            End Get
+        End Property
+
         Public Property AllowDelete As Boolean
             Get
                 Return AllowUserToDeleteRows
@@ -40,8 +61,7 @@ Namespace Global.C1.Win.C1TrueDBGrid
         ''' Deletes the current row of the bound list.
         ''' </summary>
         Public Sub Delete()
-            Dim rows = CType(BindingContext(DataSource, DataMember), CurrencyManager)
-            If rows.Count > 0 Then rows.RemoveAt(rows.Position)
+            If BoundRows.Count > 0 Then BoundRows.RemoveAt(BoundRows.Position)
         End Sub
     End Class
 
