@@ -204,6 +204,7 @@ Public Class Main
                 Exit For
             End If
         Next J
+        If J > EndPoint Then MyPointer = 2 ' no case confirmed: go on with the next line, not Special again
         Return
     End Sub
 
