@@ -22,27 +22,15 @@ Namespace Global.System.Speech.Recognition
     Public Class RecognitionEventArgs
         Inherits EventArgs
 
-        Public ReadOnly Property Result As RecognitionResult
-
-        Friend Sub New(result As RecognitionResult)
-            Me.Result = result
-        End Sub
+        Public Property Result As RecognitionResult
     End Class
 
     Public Class SpeechRecognizedEventArgs
         Inherits RecognitionEventArgs
-
-        Friend Sub New(text As String)
-            MyBase.New(New RecognitionResult(text))
-        End Sub
     End Class
 
     Public Class SpeechRecognitionRejectedEventArgs
         Inherits RecognitionEventArgs
-
-        Friend Sub New(text As String)
-            MyBase.New(New RecognitionResult(text))
-        End Sub
     End Class
 
     Public Class DictationGrammar
@@ -54,7 +42,7 @@ Namespace Global.System.Speech.Recognition
         Public Event SpeechRecognitionRejected As EventHandler(Of SpeechRecognitionRejectedEventArgs)
 
         Public Sub EmulateRecognizeAsync(inputText As String)
-            RaiseEvent SpeechRecognized(Me, New SpeechRecognizedEventArgs(inputText))
+            RaiseEvent SpeechRecognized(Me, New SpeechRecognizedEventArgs With {.Result = New RecognitionResult(inputText)})
         End Sub
     End Class
 
@@ -104,7 +92,7 @@ Namespace Global.System.Speech.Recognition
         Private Sub Recognize(state As Object)
             Dim phrase As String = Nothing
             Do While Listening Is Me AndAlso Phrases.TryDequeue(phrase)
-                RaiseEvent SpeechRecognized(Me, New SpeechRecognizedEventArgs(phrase))
+                RaiseEvent SpeechRecognized(Me, New SpeechRecognizedEventArgs With {.Result = New RecognitionResult(phrase)})
             Loop
         End Sub
 
