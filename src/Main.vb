@@ -30,13 +30,14 @@ Public Class Main
 
     Private Function CanOpenDatabase() As Boolean
         Try
-            ' The connection is only opened to test it, and Using closes it again. Only
-            ' OleDbException is caught; other exception types from Open are not handled here.
+            ' The connection is only opened to test it, and Using closes it again. A provider that
+            ' is not installed throws InvalidOperationException; a file that can't be opened throws
+            ' OleDbException.
             Using conn As New OleDbConnection(My.Settings.SA5ConnectionString)
                 conn.Open()
             End Using
             Return True
-        Catch ex As OleDbException
+        Catch ex As Exception When TypeOf ex Is OleDbException OrElse TypeOf ex Is InvalidOperationException
             MessageBox.Show(
             "Synthetic Auditor cannot open the database." & vbCrLf &
             "This usually means the Microsoft Access Database Engine (32-bit) is missing." & vbCrLf & vbCrLf &
@@ -128,7 +129,7 @@ Public Class Main
             ReduceString(2, J + 1) = Me.SA5DataSet.Tables(8).Rows(J).ItemArray(1).ToString
         Next J
         PersistCode = 6
-        Persist = "H"
+        Persist = "M"
         YourName = "Name "
 
     End Sub
@@ -187,8 +188,7 @@ Public Class Main
                         Select Case MyPointer
                             Case 4
                                 Exit For
-                            Case 1
-                                Finish()
+                            Case 1, 5 ' AnyMore's No path has already run Finish()
                                 Return
                             Case 2
                                 Exit Do
@@ -237,9 +237,9 @@ Public Class Main
                 If ResponseNumber = 6 Then '--------------------- Yes i want to change something ----------------------
                     OutputS = BasicD(13) '--------------------- Reduce complete ----------------------
                     Question()
-                    ' CInt throws on empty or non-numeric input.
-                    Dim MyInputAge As Integer = CInt(InputS)
-                    If RealAge = MyInputAge Then
+                    ' Empty or non-numeric input is not the age, so it is asked again.
+                    Dim MyInputAge As Integer
+                    If Integer.TryParse(InputS, MyInputAge) AndAlso RealAge = MyInputAge Then
                         '---------------- Age Confirmed so give normal wrap up and exit sub not reset pointer
                         OutputS = BasicD(16) '--------------------- Reduce complete ----------------------
                         SpeakText()
@@ -511,12 +511,13 @@ Public Class Main
         ' shown; 2 and above show a message box whose result drives the branching.
         If SkipNumber < 2 Then
             Dim Spoken As String
-            Dim VoiceDialog As New VoiceInputDialog(OutputS)
-            If VoiceDialog.ShowDialog() = DialogResult.OK Then
-                Spoken = VoiceDialog.CapturedSpeech
-            Else
-                Spoken = ""
-            End If
+            Using VoiceDialog As New VoiceInputDialog(OutputS)
+                If VoiceDialog.ShowDialog() = DialogResult.OK Then
+                    Spoken = VoiceDialog.CapturedSpeech
+                Else
+                    Spoken = ""
+                End If
+            End Using
             TextBox1.AppendText(Spoken)
             TextBox1.AppendText(vbCrLf)
         Else

@@ -402,6 +402,7 @@ Partial Public Class SA5DataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub New()
             MyBase.New("SpecialCase", "ID", "Description", "Primary Question (Y/N)", "Count", "Enhance Process", "2nd Question (Input)", "3rd Question (Input)", "4th Question (Input)")
+            Me.CountColumn.DefaultValue = CShort(0) ' a new case has no yes answers yet; Special adds one to it
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

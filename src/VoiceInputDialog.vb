@@ -77,4 +77,13 @@ Public Class VoiceInputDialog
         DialogResult = DialogResult.OK
         Close()
     End Sub
+
+    Private Sub VoiceInputDialog_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' Closed by the window's close button: the engine stops listening as in CloseDialog.
+        If DialogResult <> DialogResult.OK Then
+            RemoveHandler engine.SpeechRecognized, AddressOf Engine_SpeechRecognized
+            engine.RecognizeAsyncStop()
+            engine.Dispose()
+        End If
+    End Sub
 End Class

@@ -11,6 +11,7 @@ Namespace Global.System.Data.OleDb
 
         Friend ReadOnly Connection As Mono.Data.Sqlite.SqliteConnection
         Private ReadOnly FileName As String
+        Private ReadOnly Provider As String
 
         ''' <summary>
         ''' |DataDirectory| stands for the AppDomain's "DataDirectory" data when it is set, else the
@@ -18,15 +19,19 @@ Namespace Global.System.Data.OleDb
         ''' </summary>
         Public Sub New(connectionString As String)
             Dim parts As New Common.DbConnectionStringBuilder With {.ConnectionString = connectionString}
+            Provider = parts("Provider").ToString
             Dim dataDirectory As String = If(AppDomain.CurrentDomain.GetData("DataDirectory"), AppDomain.CurrentDomain.BaseDirectory)
             FileName = IO.Path.Combine(dataDirectory, parts("Data Source").ToString.Replace("|DataDirectory|", "").TrimStart("\"c).Replace("\"c, IO.Path.DirectorySeparatorChar))
             Connection = New Mono.Data.Sqlite.SqliteConnection("Data Source=" & FileName & ";FailIfMissing=True")
         End Sub
 
         ''' <summary>
-        ''' Like the Access engine, opening a file that is not there throws OleDbException.
+        ''' The Access engine is the one provider installed here: another provider throws
+        ''' InvalidOperationException, as OLE DB does for a provider that is not registered. Like the
+        ''' Access engine, opening a file that is not there throws OleDbException.
         ''' </summary>
         Public Sub Open()
+            If Provider <> "Microsoft.ACE.OLEDB.12.0" Then Throw New InvalidOperationException("The '" & Provider & "' provider is not registered on the local machine.")
             If Not IO.File.Exists(FileName) Then Throw New OleDbException("Could not find file '" & FileName & "'.")
             Connection.Open()
         End Sub

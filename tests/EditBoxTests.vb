@@ -31,6 +31,13 @@ Public Class EditBoxTests
         box.C1TrueDBGrid2.CurrentCell = box.C1TrueDBGrid2.Rows(1).Cells(0)
         box.Button3.PerformClick()
         Assert.Equal("I see.|Let us look at that more closely.|A new line.", Query("SELECT group_concat([String], '|') FROM Contact1"))
+
+        box.TabControl1.SelectedTab = box.TabPage10
+        Dim cases = CType(box.BindingContext(box.SpecialCaseBindingSource), CurrencyManager)
+        cases.AddNew()
+        CType(cases.Current, DataRowView)("Primary Question (Y/N)") = "Do you travel for work?"
+        box.Button19.PerformClick()
+        Assert.Equal(0, CInt(Query("SELECT Count FROM SpecialCase WHERE ID = 3"))) ' Special adds one to it
     End Sub
 
     <Fact>

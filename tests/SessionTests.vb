@@ -82,6 +82,17 @@ Public Class SessionTests
     End Sub
 
     <Fact>
+    Public Sub SpecialCaseFollowUpThatEndsTheRoundAsksFinishOnce()
+        Dim form = StartMain()
+        Module1.SkipNumber = 2 ' as AnyMore leaves it for Special
+        Using dialogs As New Dialogs("Yes", "an answer", "Speak Done", "No", "No", "Yes", "Yes")
+            form.Special()
+            Assert.Equal(6, dialogs.Seen.Count)
+        End Using
+        Assert.Equal(1, Module1.MyPointer)
+    End Sub
+
+    <Fact>
     Public Sub FinishStartsANewRoundOrChecksTheAgeUntilRightThenSaysFarewell()
         Dim form = StartMain()
         Module1.RealAge = 27
@@ -95,12 +106,13 @@ Public Class SessionTests
 
         form.TextBox1.Clear()
         form.Button1.Enabled = False
-        Using dialogs As New Dialogs("No", "No", "nothing else", "Speak Done", "Yes", "20", "27", "Speak Done", "Yes", "27")
+        Using dialogs As New Dialogs("No", "No", "nothing else", "Speak Done", "Yes", "20", "27", "Speak Done", "Yes", "twenty", "27", "Speak Done", "Yes", "27")
             form.Finish()
-            Assert.Equal(10, dialogs.Seen.Count)
+            Assert.Equal(14, dialogs.Seen.Count)
         End Using
         Dim transcript = Lines(form).Where(Function(l) l <> "").ToArray()
         Assert.Contains(Module1.BasicD(15) & " 20.", transcript)
+        Assert.Contains(Module1.BasicD(15) & " twenty.", transcript)
         Dim hour = Now.Hour
         Dim farewell = If(hour < 6, 18, If(hour < 12, 19, If(hour < 18, 20, If(hour < 23, 21, 22))))
         Assert.Equal({Module1.BasicD(16), Module1.BasicD(17) & " Ann", Module1.BasicD(farewell)}, transcript.Skip(transcript.Length - 3))

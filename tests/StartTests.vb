@@ -22,23 +22,33 @@ Public Class StartTests
         Assert.Equal(6, Module1.PersistCode)
     End Sub
 
-    <Fact>
-    Public Sub MissingDatabaseShowsTheMessageAndLoadsNothing()
-        File.Delete(Database)
+    ''' <summary>The database file is missing, or the connection string names an engine that is not installed.</summary>
+    <Theory>
+    <InlineData("Microsoft.ACE.OLEDB.12.0", False, "SA5.accdb")>
+    <InlineData("Microsoft.ACE.OLEDB.16.0", True, "'Microsoft.ACE.OLEDB.16.0' provider is not registered")>
+    Public Sub MissingDatabaseOrEngineShowsTheMessageAndLoadsNothing(provider As String, fileThere As Boolean, details As String)
+        If Not fileThere Then File.Delete(Database)
+        Dim settings = Global.SpeechRecignition5.My.MySettings.Default
+        Dim given = settings.SA5ConnectionString
+        settings("SA5ConnectionString") = given.Replace("Microsoft.ACE.OLEDB.12.0", provider)
         Dim form As Main
         Dim failures As New List(Of Exception)
         Dim failed As Threading.ThreadExceptionEventHandler = Sub(sender, e) failures.Add(e.Exception)
         AddHandler Application.ThreadException, failed
-        Using dialogs As New Dialogs("OK")
-            form = StartMain()
-            Assert.Single(dialogs.Seen)
-            Assert.StartsWith("Database Error: Synthetic Auditor cannot open the database.", dialogs.Seen(0))
-            Assert.Contains("SA5.accdb", dialogs.Seen(0))
-        End Using
-        RemoveHandler Application.ThreadException, failed
+        Try
+            Using dialogs As New Dialogs("OK")
+                form = StartMain()
+                Assert.Single(dialogs.Seen)
+                Assert.StartsWith("Database Error: Synthetic Auditor cannot open the database.", dialogs.Seen(0))
+                Assert.Contains(details, dialogs.Seen(0))
+            End Using
+        Finally
+            RemoveHandler Application.ThreadException, failed
+            settings("SA5ConnectionString") = given
+        End Try
         Assert.Empty(failures)
         Assert.Equal(0, form.SA5DataSet.BasicInfo.Rows.Count)
-        Assert.False(File.Exists(Database))
+        Assert.Equal(fileThere, File.Exists(Database))
     End Sub
 
     ''' <summary>Exit ends the process, so it runs as the README starts it: mono on a folder with the database.</summary>
