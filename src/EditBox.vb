@@ -9,7 +9,7 @@ Public Class EditBox
     ''' Every adapter has ClearBeforeFill = True, so each Fill replaces the table's rows instead of
     ''' appending to them.
     ''' </summary>
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub EditBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.SpecialCaseTableAdapter.Fill(Me.SA5DataSet.SpecialCase)
         Me.ReduceStringTableAdapter.Fill(Me.SA5DataSet.ReduceString)
         Me.ReduceQuestTableAdapter.Fill(Me.SA5DataSet.ReduceQuest)

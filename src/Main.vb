@@ -25,7 +25,7 @@ Public Class Main
             Application.Exit()
             Return
         End If
-        Form1_Load(sender, e)
+        LoadSessionData(sender, e)
     End Sub
 
     Private Function CanOpenDatabase() As Boolean
@@ -50,7 +50,7 @@ Public Class Main
             Return False
         End Try
     End Function
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub LoadSessionData(sender As Object, e As EventArgs)
         recog.EmulateRecognizeAsync(1)
         AddHandler recog.SpeechRecognized, AddressOf Recevent
         AddHandler recog.SpeechRecognitionRejected, AddressOf Recfailevent
