@@ -135,20 +135,17 @@ Public Class Main
     End Sub
 
     Sub PersistCheck()
-        Dim Q As String
-        ' The string values are converted to Boolean implicitly.
-        HighToolStripMenuItem.Checked = "False"
-        MediumToolStripMenuItem.Checked = "False"
-        LowToolStripMenuItem.Checked = "False"
+        HighToolStripMenuItem.Checked = False
+        MediumToolStripMenuItem.Checked = False
+        LowToolStripMenuItem.Checked = False
 
-        Q = Persist
-        Select Case Q
+        Select Case Persist
             Case "H"
-                HighToolStripMenuItem.Checked = "True"
+                HighToolStripMenuItem.Checked = True
             Case "M"
-                MediumToolStripMenuItem.Checked = "True"
+                MediumToolStripMenuItem.Checked = True
             Case "L"
-                LowToolStripMenuItem.Checked = "True"
+                LowToolStripMenuItem.Checked = True
         End Select
 
 
@@ -156,11 +153,9 @@ Public Class Main
     Sub Special()
 
         Dim J, K, EndPoint As Integer
-        Dim IntX As String
 
         '-------------- Check for Special  cases  --------------
-        IntX = Me.SA5DataSet.Tables(9).Rows.Count
-        EndPoint = IntX
+        EndPoint = Me.SA5DataSet.Tables(9).Rows.Count
 
         '-------------- Loop through special cases kicking off at least one of their questions --------------
 
@@ -210,8 +205,7 @@ Public Class Main
 
     Private Sub CalculateAge()
         ' Days divided by 365 and truncated, so 10000 days gives 27.39, which becomes 27.
-        Dim Diff As Integer = DateDiff("d", RawAge, Now) 'Date() VB9.0 for modern date type
-        RealAge = Int(Diff / 365)
+        RealAge = Int(DateDiff("d", RawAge, Now) / 365)
     End Sub
 
     Public Sub Finish()
@@ -245,9 +239,8 @@ Public Class Main
                         SpeakText()
                         OutputS = BasicD(17) & " " & YourName '--------------------- Reduce complete ----------------------
                         SpeakText()
-                        Dim ThisHour As Integer = Now().Hour
                         ' The five ranges cover hours 0-5, 6-11, 12-17, 18-22 and 23.
-                        Select Case ThisHour
+                        Select Case Now.Hour
                             Case Is < 6
                                 OutputS = BasicD(18) '--------------------- Reduce complete ----------------------
                                 SpeakText()
@@ -264,7 +257,7 @@ Public Class Main
                                 OutputS = BasicD(22) '--------------------- Reduce complete ----------------------
                                 SpeakText()
                         End Select
-                        Button1.Enabled = "True" '----------------enable start button to accept re-start
+                        Button1.Enabled = True '----------------enable start button to accept re-start
                         ' MyPointer 5 is what makes the main loop in Button1_Click leave.
                         MyPointer = 5 ' -------------------- next point only comes in if button enabled and start clicked
                         Exit Do
@@ -309,7 +302,6 @@ Public Class Main
 
     Public Sub GetControlData()
         Dim RandomIndex As Integer
-        Dim ListCount As String = ""
         Randomize()
         ' 0 is Contact1, 1 Contact2, 2 Content1, 3 Content2 and 4 ReduceQuest. Any other value
         ' leaves OutputS as it was.
@@ -320,29 +312,23 @@ Public Class Main
                 ' reads slot 0, which the load loops never fill.
                 RandomIndex = Int(Rnd() * Contact1Count)
                 OutputS = Contact1(RandomIndex + 1)
-                ListCount = Contact1Count
             Case 1
                 RandomIndex = Int(Rnd() * Contact2Count)
                 OutputS = Contact2(RandomIndex + 1)
-                ListCount = Contact2Count
             Case 2
                 RandomIndex = Int(Rnd() * Content1Count)
                 OutputS = Content1(RandomIndex + 1)
-                ListCount = Content1Count
             Case 3
                 RandomIndex = Int(Rnd() * Content2Count)
                 OutputS = Content2(RandomIndex + 1)
-                ListCount = Content2Count
             Case 4
                 RandomIndex = Int(Rnd() * ReduceQuestCount)
                 OutputS = ReduceQuest(RandomIndex + 1)
-                ListCount = ReduceQuestCount
         End Select
     End Sub
 
     Public Sub GetDoubleData()
         Dim RandomIndex As Integer
-        Dim ListCount As String = ""
         Randomize()
         ' 0 is ContactString1, 1 ContactString2 and 2 ReduceString. Any other value leaves
         ' StringOne and StringTwo unchanged.
@@ -351,17 +337,14 @@ Public Class Main
                 RandomIndex = Int(Rnd() * ContactString1Count)
                 StringOne = ContactString1(1, RandomIndex + 1)
                 StringTwo = ContactString1(2, RandomIndex + 1)
-                ListCount = ContactString1Count
             Case 1
                 RandomIndex = Int(Rnd() * ContactString2Count)
                 StringOne = ContactString2(1, RandomIndex + 1)
                 StringTwo = ContactString2(2, RandomIndex + 1)
-                ListCount = ContactString2Count
             Case 2
                 RandomIndex = Int(Rnd() * ReduceStringCount)
                 StringOne = ReduceString(1, RandomIndex + 1)
                 StringTwo = ReduceString(2, RandomIndex + 1)
-                ListCount = ReduceStringCount
         End Select
     End Sub
 
@@ -463,7 +446,7 @@ Public Class Main
                 CalculateAge()
                 Exit Do
             End If
-            Dim Answer As Integer = MsgBox("Please use format MM/DD/YY", MsgBoxStyle.Information, "Information")
+            MsgBox("Please use format MM/DD/YY", MsgBoxStyle.Information, "Information")
         Loop
         OutputS = YourName & " " & BasicD(4)
         SpeakText()
@@ -531,12 +514,10 @@ Public Class Main
         TextBox1.AppendText(OutputS)
         TextBox1.AppendText(vbCrLf)
         speaker.Speak(OutputS)
-        Dim TextLength As Integer = Len(OutputS)
         ' Roughly one timer tick per ten characters. CInt rounds half to even, so 45 characters
         ' gives 4.5, which becomes 4 ticks; with the default 100 ms Timer interval that is about
         ' 0.4 s.
-        TextLength = CInt(TextLength / 10)
-        PauseTime = TextLength
+        PauseTime = CInt(Len(OutputS) / 10)
         Pause()
     End Sub
 
@@ -597,7 +578,7 @@ Public Class Main
 
     Private Function AceInstalled() As Boolean
         Try
-            Dim f = System.Data.Common.DbProviderFactories.GetFactory("Microsoft.ACE.OLEDB.12.0")
+            System.Data.Common.DbProviderFactories.GetFactory("Microsoft.ACE.OLEDB.12.0")
             Return True ' Provider found
         Catch
             Return False ' Provider not found
@@ -605,7 +586,7 @@ Public Class Main
     End Function
     Private Function AceBitnessMismatch() As Boolean
         Try
-            Dim f = System.Data.Common.DbProviderFactories.GetFactory("Microsoft.ACE.OLEDB.12.0")
+            System.Data.Common.DbProviderFactories.GetFactory("Microsoft.ACE.OLEDB.12.0")
             Return False ' Provider found and correct bitness
         Catch ex As Exception
             ' Detection depends on the exception message text containing this phrase.
