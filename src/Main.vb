@@ -71,18 +71,17 @@ Public Class Main
 
 
         '---------------------------------------------------------------------------------------------Get Counts for arrays
-        Dim BasicCount As String = Me.SA5DataSet.Tables(0).Rows.Count.ToString  'Could have acessed the datasets directly here
+        Dim BasicCount As Integer = Me.SA5DataSet.Tables(0).Rows.Count  'Could have acessed the datasets directly here
         ' Tables(n) is positional and must match the dataset's table order; Special reads
-        ' SpecialCase as Tables(9). The counts are kept as strings and converted implicitly in the
-        ' loops.
-        Contact1Count = Me.SA5DataSet.Tables(1).Rows.Count.ToString
-        Contact2Count = Me.SA5DataSet.Tables(2).Rows.Count.ToString
-        ContactString1Count = Me.SA5DataSet.Tables(3).Rows.Count.ToString
-        ContactString2Count = Me.SA5DataSet.Tables(4).Rows.Count.ToString
-        Content1Count = Me.SA5DataSet.Tables(5).Rows.Count.ToString
-        Content2Count = Me.SA5DataSet.Tables(6).Rows.Count.ToString
-        ReduceQuestCount = Me.SA5DataSet.Tables(7).Rows.Count.ToString
-        ReduceStringCount = Me.SA5DataSet.Tables(8).Rows.Count.ToString
+        ' SpecialCase as Tables(9).
+        Contact1Count = Me.SA5DataSet.Tables(1).Rows.Count
+        Contact2Count = Me.SA5DataSet.Tables(2).Rows.Count
+        ContactString1Count = Me.SA5DataSet.Tables(3).Rows.Count
+        ContactString2Count = Me.SA5DataSet.Tables(4).Rows.Count
+        Content1Count = Me.SA5DataSet.Tables(5).Rows.Count
+        Content2Count = Me.SA5DataSet.Tables(6).Rows.Count
+        ReduceQuestCount = Me.SA5DataSet.Tables(7).Rows.Count
+        ReduceStringCount = Me.SA5DataSet.Tables(8).Rows.Count
 
         '-------------------------------------------------------------------------------------------set array values
         Dim J As Integer

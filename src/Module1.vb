@@ -14,20 +14,20 @@ Module Module1
     Public PersistCode As Short
     Public Persist As String
     Public SkipNumber As Short
-    Public Contact1Count As String
-    Public Contact2Count As String
-    Public Content1Count As String
-    Public Content2Count As String
-    Public ReduceQuestCount As String
+    Public Contact1Count As Integer
+    Public Contact2Count As Integer
+    Public Content1Count As Integer
+    Public Content2Count As Integer
+    Public ReduceQuestCount As Integer
     ''' <summary>
     ''' Dimensions are 3 by 101, with rows 0 to 2 and columns 0 to 100.
     ''' </summary>
     Public ContactString1(2, 100) As String
-    Public ContactString1Count As String
+    Public ContactString1Count As Integer
     Public ContactString2(2, 100) As String
-    Public ContactString2Count As String
+    Public ContactString2Count As Integer
     Public ReduceString(2, 100) As String
-    Public ReduceStringCount As String
+    Public ReduceStringCount As Integer
     Public Contact1(100) As String
     Public Content1(100) As String
     Public Contact2(100) As String

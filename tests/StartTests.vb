@@ -10,7 +10,7 @@ Public Class StartTests
         Assert.Equal("Hello, I am the Synthetic Auditor.", Module1.BasicD(1))
         Assert.Equal("What is your name?", Module1.BasicD(2))
         Assert.Equal("Good night. Goodbye.", Module1.BasicD(22))
-        Assert.Equal({"3", "3", "3", "3", "3", "3", "3", "3"}, {Module1.Contact1Count, Module1.Contact2Count, Module1.ContactString1Count, Module1.ContactString2Count, Module1.Content1Count, Module1.Content2Count, Module1.ReduceQuestCount, Module1.ReduceStringCount})
+        Assert.Equal({3, 3, 3, 3, 3, 3, 3, 3}, {Module1.Contact1Count, Module1.Contact2Count, Module1.ContactString1Count, Module1.ContactString2Count, Module1.Content1Count, Module1.Content2Count, Module1.ReduceQuestCount, Module1.ReduceStringCount})
         Assert.Equal("I see.", Module1.Contact1(1))
         Assert.Equal("Let us go on.", Module1.Contact2(3))
         Assert.Equal("What did you work on yesterday?", Module1.Content1(3))
