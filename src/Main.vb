@@ -162,9 +162,9 @@ Public Class Main
             ' Column 2 holds the special case's opening question, column 3 its yes count and
             ' columns 4 onward its follow-ups.
             OutputS = Me.SA5DataSet.Tables(9).Rows(J - 1).ItemArray(2).ToString
-            BoxType = 4  '---------------------------------------------ask question of special case
+            BoxType = MsgBoxStyle.YesNo  '---------------------------------------------ask question of special case
             Reply()
-            If ResponseNumber = 6 Then  ' user says yes
+            If ResponseNumber = MsgBoxResult.Yes Then  ' user says yes
                 Me.SA5DataSet.Tables(9).Rows(J - 1).Item(3) += 1 '-------------- update the count in the dataset
                 Me.Validate() '-------------- this is required to get the information to the underlying dataset
                 SpecialCaseBindingSource.EndEdit() '-------------- for the change to take 
@@ -209,11 +209,11 @@ Public Class Main
 
     Public Sub Finish()
         '--------------- Ask if there are any other activities to add-------------------------    
-        BoxType = 4
+        BoxType = MsgBoxStyle.YesNo
         OutputS = BasicD(11)
         Reply()
         ' Yes sets MyPointer 1, so the main loop starts a new round with FirstLine.
-        If ResponseNumber = 6 Then ' ={pitfall. test if "6" or "7" 
+        If ResponseNumber = MsgBoxResult.Yes Then
             OutputS = BasicD(10)
             SpeakText()
             MyPointer = 1
@@ -224,10 +224,10 @@ Public Class Main
 
                 '--------------- Ask how many reducing activities added if any                       
                 OutputS = BasicD(12) '--------------------- Reduce complete ----------------------
-                BoxType = 4
+                BoxType = MsgBoxStyle.YesNo
                 SkipNumber = 2 ' GoAgain at the end of the loop leaves SkipNumber below 2; keep Reply on the message box
                 Reply()
-                If ResponseNumber = 6 Then '--------------------- Yes i want to change something ----------------------
+                If ResponseNumber = MsgBoxResult.Yes Then '--------------------- Yes i want to change something ----------------------
                     OutputS = BasicD(13) '--------------------- Reduce complete ----------------------
                     Question()
                     ' Empty or non-numeric input is not the age, so it is asked again.
@@ -295,7 +295,7 @@ Public Class Main
         ' InputS is the answer to the Question above, spoken back between the two halves of the
         ' pair.
         OutputS = StringOne & " " & InputS & " " & StringTwo
-        BoxType = 0
+        BoxType = MsgBoxStyle.OkOnly
         Reply()
     End Sub
 
@@ -353,9 +353,9 @@ Public Class Main
         SkipNumber = 2
         GetDoubleData()
         OutputS = StringOne & " " & InputS & " " & StringTwo
-        BoxType = 4
+        BoxType = MsgBoxStyle.YesNo
         Reply()
-        If ResponseNumber = 6 Then
+        If ResponseNumber = MsgBoxResult.Yes Then
             RCounter += 1
             ' RCounter counts Yes answers. The first two set MyPointer 3 (GoAgain); the third sets
             ' MyPointer 4 (Special) and starts the count again.
@@ -369,9 +369,9 @@ Public Class Main
             ' SkipNumber 4 picks a ReduceQuest prompt and keeps Reply on the message-box branch.
             SkipNumber = 4
             GetControlData()
-            BoxType = 4
+            BoxType = MsgBoxStyle.YesNo
             Reply()
-            If ResponseNumber = 6 Then
+            If ResponseNumber = MsgBoxResult.Yes Then
                 MyPointer = 2
                 RCounter = 0
             Else
@@ -391,7 +391,7 @@ Public Class Main
         SkipNumber = 1
         GetDoubleData()
         OutputS = StringOne & " " & InputS & " " & StringTwo
-        BoxType = 0
+        BoxType = MsgBoxStyle.OkOnly
         Reply()
     End Sub
 
@@ -420,7 +420,7 @@ Public Class Main
         SpeakText()
         GetDoubleData()
         OutputS = StringOne & " " & InputS & " " & StringTwo
-        BoxType = 0
+        BoxType = MsgBoxStyle.OkOnly
         Reply()
     End Sub
 
